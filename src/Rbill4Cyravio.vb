@@ -1,6 +1,11 @@
 Imports DevExpress.XtraReports.UI
 Public Class RBill4Cyravio
     Dim TotalAmt As Double = 0
+    Private Sub RBill4Cyravio_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        ' Each printout of the report sums its amounts afresh.
+        TotalAmt = 0
+    End Sub
+
     Private Sub cellTotal_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellTotal.BeforePrint
 
     End Sub

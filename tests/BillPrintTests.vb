@@ -20,8 +20,8 @@ Public Class BillPrintTests
     End Sub
 
     ' As the shop program does it: set the bill on an IBillPrint and call CreatePrint.
-    Private Shared Function Print(ByVal Store As Integer, ByVal Series As String, ByVal Number As Integer) As RBill4Cyravio
-        Dim Printer As IBillPrint = New Cyravio()
+    Private Shared Function Print(ByVal Store As Integer, ByVal Series As String, ByVal Number As Integer, Optional ByVal Printer As IBillPrint = Nothing) As RBill4Cyravio
+        If Printer Is Nothing Then Printer = New Cyravio()
         Printer.StoreCode = Store
         Printer.TransactionDate = New Date(2026, 12, 1)
         Printer.TransactionSeries = Series
@@ -31,7 +31,9 @@ Public Class BillPrintTests
 
     <Fact>
     Public Sub CreatePrint_FillsTheReportFromTheBill()
-        Dim Report As RBill4Cyravio = Print(1, "A", 125)
+        Dim Printer As New Cyravio()
+        Dim Report As RBill4Cyravio = Print(1, "A", 125, Printer)
+        Assert.Equal("1", Printer.Result)
         Assert.Equal("Lotus Spa", Report.lblStoreName.Text)
         Assert.Equal("12 Park Street, First Floor, " & vbCrLf & "Near the Station, Chennai - 600001." & vbCrLf & "Phone : 044-2811234", Report.lblStoreAddress.Text)
         Assert.Equal("STC# : STC-4711", Report.lblstc.Text)
@@ -53,7 +55,10 @@ Public Class BillPrintTests
     <Fact>
     Public Sub PrintedReport_ListsTheLinesAndSumsTheTotal()
         Dim Printed As String = Path.GetTempFileName()
-        Print(1, "A", 125).ExportToText(Printed)
+        Dim Report As RBill4Cyravio = Print(1, "A", 125)
+        ' Printed twice, as after a preview: the second printout does not add the amounts again.
+        Report.ExportToText(Printed)
+        Report.ExportToText(Printed)
         Dim Lines As String() = File.ReadAllLines(Printed)
         Assert.Contains("1" & vbTab & "Head Massage" & vbTab & "Kavitha" & vbTab & "1200.00" & vbTab & "1200.00", Lines)
         Assert.Contains("2" & vbTab & "Manicure" & vbTab & "Divya" & vbTab & "350.50" & vbTab & "350.50", Lines)
@@ -67,7 +72,9 @@ Public Class BillPrintTests
     <InlineData(1, "A", 99)>
     <InlineData(1, "Z", 1)>
     Public Sub UnreadableBill_ComesBackUnfilled(ByVal Store As Integer, ByVal Series As String, ByVal Number As Integer)
-        Dim Report As RBill4Cyravio = Print(Store, Series, Number)
+        Dim Printer As New Cyravio()
+        Dim Report As RBill4Cyravio = Print(Store, Series, Number, Printer)
+        Assert.NotEqual("1", Printer.Result)
         Assert.Equal("Store Name", Report.lblStoreName.Text)
         Assert.Null(Report.CellBNo.Text)
         Assert.Null(Report.DataSource)

@@ -103,6 +103,12 @@ Public Class Cyravio
             Me.Print_Type = Value
         End Set
     End Property
+    ' "1" when the last CreatePrint filled the report, else the message of the error that stopped it.
+    Public ReadOnly Property Result() As String
+        Get
+            Return Me.PrintResult
+        End Get
+    End Property
     ''' <summary>
     ''' Reads the bill header and lines, store and customer details and bill options, and returns
     ''' the filled report.
@@ -359,7 +365,8 @@ Public Class Cyravio
             If Not Con.State = ConnectionState.Closed Then Con.Close()
         End Try
         ' The Catch above turns any failure into a returned report holding only what was filled
-        ' before the error.
+        ' before the error; Result tells the caller of it.
+        PrintResult = ExceptionMessage
         Return ThisReport
     End Function
 
