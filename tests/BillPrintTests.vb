@@ -1,6 +1,8 @@
 Imports System.Data
 Imports System.Data.Common
+Imports System.Globalization
 Imports System.IO
+Imports System.Threading
 Imports Fennoren.Bill.Transaction
 Imports Fennoren.Shopaid.Data4Sql
 Imports Fennoren.Shopaid.Interfaces
@@ -64,6 +66,15 @@ Public Class BillPrintTests
         Assert.Contains("2" & vbTab & "Manicure" & vbTab & "Divya" & vbTab & "350.50" & vbTab & "350.50", Lines)
         ' The header's BillAmount is 999: the printed Total is the sum of the lines.
         Assert.Contains("Total :" & vbTab & "1550.50", Lines)
+        ' Where the decimal separator is a comma, the cents still add up.
+        Dim Culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Try
+            Report.ExportToText(Printed)
+        Finally
+            Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+        Assert.Contains("Total :" & vbTab & "1550,50", File.ReadAllLines(Printed))
     End Sub
 
     <Theory>

@@ -24,11 +24,13 @@ Namespace Web.Util4BillPrint
 
         ''' <summary>
         ''' The bill lines as &lt;BillInfo&gt; with one Products element a line, with their schema so
-        ''' that the Products table is there even without lines and a null value reads back as null.
+        ''' that the Products table is there even without lines and a null value reads back as null. The
+        ''' numbers go as text, as the header's do, so that the report prints and adds them alike in
+        ''' every culture.
         ''' </summary>
         Public Shared Function GetBillCopyDetail4CyravioPrint(ByVal Con As DbConnection, ByVal Params As Hashtable, ByVal Report As MISReports) As String
             Dim Lines As New DataSet("BillInfo")
-            Using Reader As DbDataReader = BillCommand(Con, "SELECT SNo AS ""SNo"", ProductName AS ""ProductName"", Salesman AS ""Salesman"", Rate AS ""Rate"", Amount AS ""Amount"", SalesTax AS ""SalesTax"" FROM BillDetail", Params).ExecuteReader()
+            Using Reader As DbDataReader = BillCommand(Con, "SELECT SNo AS ""SNo"", ProductName AS ""ProductName"", Salesman AS ""Salesman"", Rate::text AS ""Rate"", Amount::text AS ""Amount"", SalesTax::text AS ""SalesTax"" FROM BillDetail", Params).ExecuteReader()
                 Lines.Tables.Add("Products").Load(Reader)
             End Using
             For Each Column As DataColumn In Lines.Tables(0).Columns
