@@ -34,9 +34,6 @@ Public Class Cyravio
     Private Print_Mode As String
     Private PrintResult As String = "1"
     Private Con As DbConnection
-    Private Cmd As DbCommand
-    Private ParentFolderName As String
-    Private ParamTable As Hashtable
 #End Region
 
     Public Property FilePath() As String Implements IBillPrint.FilePath
@@ -126,17 +123,11 @@ Public Class Cyravio
         Dim CustCode As String
         Dim objTemp As String
         Dim ObjStoreNode As XmlNode
-        Dim FT As Integer = 64
-        Dim FL3 As String
-        Dim SAmount As Double = 0
         Dim AreaRow, ProductRow As Integer
-        Dim PaymentRow As Integer = 0
         Dim ThisReport As RBill4Cyravio
         Dim ObjTempNode As XmlNode
         Dim ObjParamTable As Hashtable
         Dim FDoc As New XmlDocument
-        Dim SPD As String = ""
-        Dim FN As String = ""
         Dim NS As NumberSeries
         Dim ObjCDocument As XmlDocument
         Dim AreaNodes As XmlNodeList
