@@ -113,8 +113,8 @@ Public Class Cyravio
     Public Function CreatePrint() As Object Implements IBillPrint.CreatePrint
         Dim ExceptionMessage As String = "1"
         Dim ClinicName As String
-        Dim CAddress As New StringBuilder
-        Dim objxtr As XmlNode
+        Dim StoreAddress As New StringBuilder
+        Dim ObjCustomerNode As XmlNode
         Dim FinalBNo As String
         Dim objBillDocument As XmlDocument
         Dim objStoreDetailsXmlDocument As XmlDocument
@@ -123,14 +123,14 @@ Public Class Cyravio
         Dim CustCode As String
         Dim objTemp As String
         Dim ObjStoreNode As XmlNode
-        Dim AreaRow, ProductRow As Integer
+        Dim ProductCount, LastPageCount As Integer
         Dim ThisReport As RBill4Cyravio
-        Dim ObjTempNode As XmlNode
+        Dim ObjPrintPatientNode As XmlNode
         Dim ObjParamTable As Hashtable
-        Dim FDoc As New XmlDocument
-        Dim NS As NumberSeries
+        Dim ObjOptionsDocument As New XmlDocument
+        Dim ObjNumberSeries As NumberSeries
         Dim ObjCDocument As XmlDocument
-        Dim AreaNodes As XmlNodeList
+        Dim ProductNodes As XmlNodeList
         Dim ObjOptionGroup As OptionGroup
 
 
@@ -183,7 +183,7 @@ Public Class Cyravio
                 If objTemp.Contains("<CustomerDetails>") Then
                     ObjCDocument = New XmlDocument
                     ObjCDocument.LoadXml(objTemp)
-                    objxtr = ObjCDocument.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
+                    ObjCustomerNode = ObjCDocument.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
                 Else
                     Throw New ApplicationException(StrHDResult + " - ssp_GetCustomerDetails4PrintOut")
                 End If
@@ -191,20 +191,20 @@ Public Class Cyravio
             ' The report body is filled only when the header lookup returned a record; the tax,
             ' discount and user fields below are set either way.
             If StrHDResult <> "No Record Found" Then
-                AreaNodes = objBillDocument.DocumentElement.SelectNodes("//BillInfo/Product")
+                ProductNodes = objBillDocument.DocumentElement.SelectNodes("//BillInfo/Product")
                 ObjOptionGroup = New OptionGroup("OptionGroupDescription = 'Bill'", Con)
                 ' Doubling single quotes lets a series name that contains a quote sit inside the
                 ' quoted filter.
-                NS = New NumberSeries("SeriesName = '" + Replace(Print_TransactionSeries, "'", "''") + "'", Con)
+                ObjNumberSeries = New NumberSeries("SeriesName = '" + Replace(Print_TransactionSeries, "'", "''") + "'", Con)
                 ' When the store has no brand name, the name comes from setup 1; if that setup is
                 ' missing, the store name stays blank.
                 If ObjStoreNode.Attributes("StoreBrandName").Value <> "" AndAlso Not ObjStoreNode.Attributes("StoreBrandName").Value Is Nothing Then
                     ClinicName = ObjStoreNode.Attributes("StoreBrandName").Value
                 Else
                     Try
-                        Dim Ss As Setup
-                        Ss = New Setup("SetupId = 1", Con)
-                        ClinicName = Ss.Information
+                        Dim ObjSetup As Setup
+                        ObjSetup = New Setup("SetupId = 1", Con)
+                        ClinicName = ObjSetup.Information
                     Catch snf As SetupNotFoundException
                     End Try
                 End If
@@ -213,70 +213,70 @@ Public Class Cyravio
                 ThisReport = New RBill4Cyravio
                 ThisReport.lblStoreName.Text = ClinicName
                 If ObjStoreNode.Attributes("Address1").Value <> "" Then
-                    CAddress.Append(ObjStoreNode.Attributes("Address1").Value + ", ")
+                    StoreAddress.Append(ObjStoreNode.Attributes("Address1").Value + ", ")
                 End If
                 If ObjStoreNode.Attributes("Address2").Value <> "" Then
                     ' Address1 and Address2 share a line; the break after Address2 starts the city
                     ' line, which is always written, with " - Pincode" only when a pincode exists.
-                    CAddress.Append(ObjStoreNode.Attributes("Address2").Value + ", " + ControlChars.NewLine)
+                    StoreAddress.Append(ObjStoreNode.Attributes("Address2").Value + ", " + ControlChars.NewLine)
                 End If
                 If ObjStoreNode.Attributes("Address3").Value <> "" Then
-                    CAddress.Append(ObjStoreNode.Attributes("Address3").Value + ", ")
+                    StoreAddress.Append(ObjStoreNode.Attributes("Address3").Value + ", ")
                 End If
                 If ObjStoreNode.Attributes("Pincode").Value <> "" Then
-                    CAddress.Append(ObjStoreNode.Attributes("CityName").Value + " - " + ObjStoreNode.Attributes("Pincode").Value + "." + ControlChars.NewLine)
+                    StoreAddress.Append(ObjStoreNode.Attributes("CityName").Value + " - " + ObjStoreNode.Attributes("Pincode").Value + "." + ControlChars.NewLine)
                 Else
-                    CAddress.Append(ObjStoreNode.Attributes("CityName").Value + "." + ControlChars.NewLine)
+                    StoreAddress.Append(ObjStoreNode.Attributes("CityName").Value + "." + ControlChars.NewLine)
                 End If
                 If ObjStoreNode.Attributes("LandLine").Value <> "" Then
-                    CAddress.Append("Phone : " + ObjStoreNode.Attributes("LandLine").Value)
+                    StoreAddress.Append("Phone : " + ObjStoreNode.Attributes("LandLine").Value)
                 End If
-                ThisReport.lblStoreAddress.Text = CAddress.ToString
-                If Not objxtr Is Nothing Then
+                ThisReport.lblStoreAddress.Text = StoreAddress.ToString
+                If Not ObjCustomerNode Is Nothing Then
                     ' A customer record with code 0 prints only the name plus "Not Furnished", and
                     ' nothing when the name is empty.
-                    If Val(objxtr.Attributes("CustomerCode").Value) <> 0 Then
-                        Dim ClinicAdd As New StringBuilder
-                        If objxtr.Attributes("CAAddress1").Value <> "" Then ClinicAdd.Append(objxtr.Attributes("CAAddress1").Value + "," + ControlChars.NewLine)
-                        If objxtr.Attributes("CAAddress2").Value <> "" Then ClinicAdd.Append(objxtr.Attributes("CAAddress2").Value + "," + ControlChars.NewLine)
-                        If objxtr.Attributes("CAAddress3").Value <> "" Then ClinicAdd.Append(objxtr.Attributes("CAAddress3").Value + "," + ControlChars.NewLine)
-                        If objxtr.Attributes("CACityName").Value <> "" Then
-                            If objxtr.Attributes("CAPinCode").Value <> "" Then
-                                ClinicAdd.Append(objxtr.Attributes("CACityName").Value + " - " + objxtr.Attributes("CAPinCode").Value + ControlChars.NewLine)
+                    If Val(ObjCustomerNode.Attributes("CustomerCode").Value) <> 0 Then
+                        Dim CustomerAddress As New StringBuilder
+                        If ObjCustomerNode.Attributes("CAAddress1").Value <> "" Then CustomerAddress.Append(ObjCustomerNode.Attributes("CAAddress1").Value + "," + ControlChars.NewLine)
+                        If ObjCustomerNode.Attributes("CAAddress2").Value <> "" Then CustomerAddress.Append(ObjCustomerNode.Attributes("CAAddress2").Value + "," + ControlChars.NewLine)
+                        If ObjCustomerNode.Attributes("CAAddress3").Value <> "" Then CustomerAddress.Append(ObjCustomerNode.Attributes("CAAddress3").Value + "," + ControlChars.NewLine)
+                        If ObjCustomerNode.Attributes("CACityName").Value <> "" Then
+                            If ObjCustomerNode.Attributes("CAPinCode").Value <> "" Then
+                                CustomerAddress.Append(ObjCustomerNode.Attributes("CACityName").Value + " - " + ObjCustomerNode.Attributes("CAPinCode").Value + ControlChars.NewLine)
                             Else
-                                ClinicAdd.Append(objxtr.Attributes("CACityName").Value + ControlChars.NewLine)
+                                CustomerAddress.Append(ObjCustomerNode.Attributes("CACityName").Value + ControlChars.NewLine)
                             End If
                         End If
                         ' Both numbers give "Phone : landline/mobile"; either one alone is printed
                         ' by itself, and neither leaves out the phone line.
-                        If objxtr.Attributes("CALandLine").Value <> "" And objxtr.Attributes("CAMobile").Value <> "" Then
-                            ClinicAdd.Append("Phone : " + objxtr.Attributes("CALandLine").Value + "/" + objxtr.Attributes("CAMobile").Value)
+                        If ObjCustomerNode.Attributes("CALandLine").Value <> "" And ObjCustomerNode.Attributes("CAMobile").Value <> "" Then
+                            CustomerAddress.Append("Phone : " + ObjCustomerNode.Attributes("CALandLine").Value + "/" + ObjCustomerNode.Attributes("CAMobile").Value)
 
-                        ElseIf objxtr.Attributes("CALandLine").Value <> "" And objxtr.Attributes("CAMobile").Value = "" Then
-                            ClinicAdd.Append("Phone : " + objxtr.Attributes("CALandLine").Value)
+                        ElseIf ObjCustomerNode.Attributes("CALandLine").Value <> "" And ObjCustomerNode.Attributes("CAMobile").Value = "" Then
+                            CustomerAddress.Append("Phone : " + ObjCustomerNode.Attributes("CALandLine").Value)
 
-                        ElseIf objxtr.Attributes("CALandLine").Value = "" And objxtr.Attributes("CAMobile").Value <> "" Then
-                            ClinicAdd.Append("Phone : " + objxtr.Attributes("CAMobile").Value)
+                        ElseIf ObjCustomerNode.Attributes("CALandLine").Value = "" And ObjCustomerNode.Attributes("CAMobile").Value <> "" Then
+                            CustomerAddress.Append("Phone : " + ObjCustomerNode.Attributes("CAMobile").Value)
                         End If
                         ' An empty address still shows the name, with "Not Furnished" in place of
                         ' the address.
-                        If ClinicAdd.ToString <> "" Then
-                            ThisReport.lblCusDetails.Text = objxtr.Attributes("CustomerName").Value + ControlChars.NewLine + ClinicAdd.ToString
+                        If CustomerAddress.ToString <> "" Then
+                            ThisReport.lblCusDetails.Text = ObjCustomerNode.Attributes("CustomerName").Value + ControlChars.NewLine + CustomerAddress.ToString
                         Else
-                            ThisReport.lblCusDetails.Text = objxtr.Attributes("CustomerName").Value + ControlChars.NewLine + "Not Furnished"
+                            ThisReport.lblCusDetails.Text = ObjCustomerNode.Attributes("CustomerName").Value + ControlChars.NewLine + "Not Furnished"
                         End If
                     Else
-                        If objxtr.Attributes("CustomerName").Value <> "" Then
-                            ThisReport.lblCusDetails.Text = objxtr.Attributes("CustomerName").Value + ControlChars.NewLine + "Not Furnished"
+                        If ObjCustomerNode.Attributes("CustomerName").Value <> "" Then
+                            ThisReport.lblCusDetails.Text = ObjCustomerNode.Attributes("CustomerName").Value + ControlChars.NewLine + "Not Furnished"
                         End If
                     End If
                 Else
-                    ' With no customer code, objxtr stays Nothing and the name comes from the bill
-                    ' header instead.
+                    ' With no customer code, ObjCustomerNode stays Nothing and the name comes from
+                    ' the bill header instead.
                     ThisReport.lblCusDetails.Text = ObjBillHdNode.Attributes("CustomerName").Value
                 End If
-                FDoc.LoadXml(ObjOptionGroup.GetOptionParametersXML(Print_StoreCode))
-                ObjTempNode = FDoc.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = 'PrintPatient']")
+                ObjOptionsDocument.LoadXml(ObjOptionGroup.GetOptionParametersXML(Print_StoreCode))
+                ObjPrintPatientNode = ObjOptionsDocument.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = 'PrintPatient']")
                 Dim Allareas As New StringBuilder
                 Allareas.Append("Rechnung" + ControlChars.NewLine)
                 ThisReport.CellBNo.Text = FinalBNo
@@ -285,15 +285,15 @@ Public Class Cyravio
                 Dim ObjXmlReader As New StringReader(strDDResult)
                 Dim ObjDataSet As New DataSet()
                 ObjDataSet.ReadXml(ObjXmlReader)
-                AreaRow = ObjDataSet.Tables(0).Rows.Count
+                ProductCount = ObjDataSet.Tables(0).Rows.Count
 
                 ' Pads the bound table to a full 32-row page: 5 lines get 27 blank rows (32 in
-                ' all), 40 lines get 24 (64 in all). Because AreaRow Mod 32 is always below 32,
-                ' the check below always passes, and a bill with exactly 32 lines gets a further
-                ' 32 blank rows.
-                ProductRow = AreaRow Mod 32
-                If ProductRow < 32 Then
-                    For i = 1 To 32 - ProductRow
+                ' all), 40 lines get 24 (64 in all). Because ProductCount Mod 32 is always below
+                ' 32, the check below always passes, and a bill with exactly 32 lines gets a
+                ' further 32 blank rows.
+                LastPageCount = ProductCount Mod 32
+                If LastPageCount < 32 Then
+                    For i = 1 To 32 - LastPageCount
                         Dim DataRow As DataRow
                         DataRow = ObjDataSet.Tables(0).NewRow
                         ObjDataSet.Tables(0).Rows.Add(DataRow)
