@@ -294,9 +294,7 @@ Public Class Cyravio
                 LastPageCount = ProductCount Mod 32
                 If LastPageCount < 32 Then
                     For i = 1 To 32 - LastPageCount
-                        Dim DataRow As DataRow
-                        DataRow = ObjDataSet.Tables(0).NewRow
-                        ObjDataSet.Tables(0).Rows.Add(DataRow)
+                        ObjDataSet.Tables(0).Rows.Add(ObjDataSet.Tables(0).NewRow)
                         If i = 1 Then
                             ' This runs after the first blank row is added, so Rows(0) exists even
                             ' for an empty table; a blank first row leaves SalesTax null and gives
@@ -326,7 +324,7 @@ Public Class Cyravio
                 ' yields 0 for a missing or non-numeric value.
                 ThisReport.cellnet.Text = Format(Val(ObjBillHdNode.Attributes("GrossAmount").Value) + Val(ObjBillHdNode.Attributes("TotalVAT").Value), "FIXED")
 
-                ThisReport.cellRod.Text = Format((CDbl(1) * Val(ObjBillHdNode.Attributes("ROD").Value)), "FIXED")
+                ThisReport.cellRod.Text = Format(Val(ObjBillHdNode.Attributes("ROD").Value), "FIXED")
 
             End If
             ' On a fully discounted bill, a tax below 1 prints as 0.00 (0.4 shows "0.00"), while 1
@@ -335,10 +333,10 @@ Public Class Cyravio
                 If Val(ObjBillHdNode.Attributes("TotalVAT").Value) >= 1 Then
                     ThisReport.CellTax.Text = Format(Val(ObjBillHdNode.Attributes("TotalVAT").Value), "FIXED")
                 Else
-                    ThisReport.CellTax.Text = Format(Val(0), "FIXED")
+                    ThisReport.CellTax.Text = Format(0, "FIXED")
                 End If
             Else
-                ThisReport.CellTax.Text = Format((Val(ObjBillHdNode.Attributes("TotalVAT").Value)), "FIXED")
+                ThisReport.CellTax.Text = Format(Val(ObjBillHdNode.Attributes("TotalVAT").Value), "FIXED")
             End If
 
             ThisReport.cellDisc.Text = Format(Val(ObjBillHdNode.Attributes("DiscountAmount").Value), "FIXED")
